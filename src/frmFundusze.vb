@@ -1,0 +1,3 @@
+Public Class frmFundusze
+
+End Class

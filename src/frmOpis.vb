@@ -1,0 +1,3 @@
+Public Class frmOpis
+
+End Class
