@@ -209,7 +209,7 @@ Partial Class frmKalkulatorUmów
         Me.lblZaliczka.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.lblZaliczka.Location = New System.Drawing.Point(256, 268)
         Me.lblZaliczka.Name = "lblZaliczka"
-        Me.lblZaliczka.Size = New System.Drawing.Size(99, 13)
+        Me.lblZaliczka.Size = New System.Drawing.Size(99, 14)
         Me.lblZaliczka.TabIndex = 102
         Me.lblZaliczka.Text = "0"
         Me.lblZaliczka.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -768,7 +768,7 @@ Partial Class frmKalkulatorUmów
         Me.lblSumaSpolecznego.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.lblSumaSpolecznego.Location = New System.Drawing.Point(253, 142)
         Me.lblSumaSpolecznego.Name = "lblSumaSpolecznego"
-        Me.lblSumaSpolecznego.Size = New System.Drawing.Size(102, 13)
+        Me.lblSumaSpolecznego.Size = New System.Drawing.Size(102, 14)
         Me.lblSumaSpolecznego.TabIndex = 8
         Me.lblSumaSpolecznego.Text = "0,00"
         Me.lblSumaSpolecznego.TextAlign = System.Drawing.ContentAlignment.MiddleRight
