@@ -240,6 +240,7 @@ Partial Public Class frmKalkulatorUmów
     ''' Resets gross to 0 and recalculates. Used after a refused net amount.
     ''' </summary>
     Public Function Zerowanie()
+        txtBrutto.Text = CStr(0)
         Brutto = 0
         BruttoToNetto()
     End Function
