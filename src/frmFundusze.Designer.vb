@@ -30,7 +30,7 @@ Partial Class frmFundusze
         Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.Label1.Location = New System.Drawing.Point(12, 12)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(440, 250)
+        Me.Label1.Size = New System.Drawing.Size(440, 190)
         Me.Label1.TabIndex = 0
         Me.Label1.Text = "Fundusz Pracy (2,45%) pracodawca opłaca za zleceniobiorcę, gdy miesięczna podstawa" & _
     " wymiaru składek na ubezpieczenia emerytalne i rentowe wynosi co najmniej minimal" & _
@@ -48,7 +48,7 @@ Partial Class frmFundusze
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.Bisque
-        Me.ClientSize = New System.Drawing.Size(464, 274)
+        Me.ClientSize = New System.Drawing.Size(464, 214)
         Me.Controls.Add(Me.Label1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
