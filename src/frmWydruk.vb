@@ -15,14 +15,20 @@ Public Class frmWydruk
     End Sub
 
     ''' <summary>
-    ''' The page carries the title, then the captions with their amounts aligned to the right.
+    ''' The page carries the title, then each caption with its amount aligned to the right, a line
+    ''' at a time.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        Dim Kwoty As New System.Drawing.StringFormat With {.Alignment = System.Drawing.StringAlignment.Far}
-        Dim Wiersze As New System.Drawing.RectangleF(e.MarginBounds.Left, e.MarginBounds.Top + 50, 400, e.MarginBounds.Height - 50)
+        Dim Opisy As String() = lblOpisy.Text.Split({vbCrLf}, StringSplitOptions.None)
+        Dim Kwoty As String() = lblKwoty.Text.Split({vbCrLf}, StringSplitOptions.None)
+        Dim DoPrawej As New System.Drawing.StringFormat With {.Alignment = System.Drawing.StringAlignment.Far}
+        Dim Wiersz As Single = e.MarginBounds.Top + 50
 
         e.Graphics.DrawString(lblTytuł.Text, lblTytuł.Font, System.Drawing.Brushes.Black, e.MarginBounds.Left, e.MarginBounds.Top)
-        e.Graphics.DrawString(lblOpisy.Text, lblOpisy.Font, System.Drawing.Brushes.Black, Wiersze)
-        e.Graphics.DrawString(lblKwoty.Text, lblKwoty.Font, System.Drawing.Brushes.Black, Wiersze, Kwoty)
+        For i As Integer = 0 To Opisy.Length - 1
+            e.Graphics.DrawString(Opisy(i), lblOpisy.Font, System.Drawing.Brushes.Black, e.MarginBounds.Left, Wiersz)
+            e.Graphics.DrawString(Kwoty(i), lblKwoty.Font, System.Drawing.Brushes.Black, e.MarginBounds.Left + 400, Wiersz, DoPrawej)
+            Wiersz += lblOpisy.Font.GetHeight(e.Graphics)
+        Next
     End Sub
 End Class
