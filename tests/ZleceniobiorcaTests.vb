@@ -110,6 +110,9 @@ Public Class ZleceniobiorcaTests
 
         Kliknij(okno.rdbStawka1775)
         Assert.Equal("78,81", okno.lblPodatekDochodowy.Text)
+
+        Kliknij(okno.rdb20)
+        Assert.Equal("177,48", okno.lblKup.Text)
     End Sub
 
     <Fact>
