@@ -2,9 +2,9 @@ Public Class frmWydruk
 
     ''' <summary>
     ''' The bill takes the amounts of the current calculation from the main window, in the order of
-    ''' the captions in lblOpisy.
+    ''' the captions in lblOpisy, when it loads and each time it is brought forward.
     ''' </summary>
-    Private Sub frmWydruk_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmWydruk_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load, MyBase.Activated
         With frmKalkulatorUmów
             lblKwoty.Text = String.Join(vbCrLf, .lblBruttoRazem.Text, .lblKup.Text, .lblDochód.Text, .lblSumaSpolecznego.Text, .lblZdrowotne.Text, .lblZaliczka.Text, .txtNetto.Text)
         End With

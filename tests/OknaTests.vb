@@ -47,6 +47,19 @@ Public Class OknaTests
         Assert.Equal(Rachunek, Widoczny(Otwarte(Of frmWydruk)().lblKwoty).Split({vbCrLf}, StringSplitOptions.None))
     End Sub
 
+    <Fact>
+    Public Sub RachunekPrzywołanyNiesieNoweKwoty()
+        Dim okno = NoweOkno()
+        okno.txtBrutto.Text = "1000"
+        okno.btnWydruk.PerformClick()
+        Dim rachunek = Otwarte(Of frmWydruk)()
+
+        okno.txtBrutto.Text = "2000"
+        GetType(Form).GetMethod("OnActivated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(rachunek, {EventArgs.Empty})
+
+        Assert.Equal({"2 000,00", "354,96", "1 420", "225,20", "159,73", "104", "1 511,07"}, Widoczny(rachunek.lblKwoty).Split({vbCrLf}, StringSplitOptions.None))
+    End Sub
+
     ''' <summary>
     ''' Raises the document's page on a bitmap three times the page's size, as a printer would
     ''' draw it, and reads the page back with tesseract.
