@@ -252,17 +252,17 @@ Partial Public Class frmKalkulatorUmów
             If Brutto <= 200 Then
                 kup = 0
                 lblKup.Text = kup.ToString("n2")
-                Zaznaczony = 0
                 'Szukanie zaznaczonych lub niezaznaczonych radio buttonów
                 If rdb20.Checked = True Then
                     Zaznaczony = 1
-                Else
+                ElseIf rdb50.Checked = True Then
                     Zaznaczony = 2
                 End If
 
 
                 ' Both cost options are cleared while the flat rate applies. Zaznaczony, set just
-                ' above, is what lets the next text change re-check the right one.
+                ' above while one is still checked and kept on later passes, is what lets the next
+                ' text change re-check the right one.
                 rdb20.Checked = False
                 rdb50.Checked = False
 
@@ -335,6 +335,7 @@ Partial Public Class frmKalkulatorUmów
                         ' Limit. For example, Limit 85528, SumaDoLimitu 80000 and computed 10000
                         ' give costs of 5528.
                         If kup + SumaDoLimitu < Limit Then
+                            lblInfoKup.Text = ""
                             Double.TryParse(SumaDoLimitu + kup, SumaKUP)
                             lblRazemKup.Text = SumaKUP.ToString("n2")
                             Double.TryParse(lblRazemKup.Text, SumaKUP)
@@ -387,12 +388,15 @@ Partial Public Class frmKalkulatorUmów
                 Double.TryParse(lblZdrowotneOdliczane.Text, ZdrowotneOdliczane)
 
                 ' The health contribution is capped at the tax that would be due without the
-                ' under-26 relief. RazemZUS and lblZdrowotneRazem were already filled with the
-                ' uncapped amount, and only the take-home pay below uses the capped one.
+                ' under-26 relief. The capped amount replaces the uncapped one in the ZUS totals
+                ' filled above and is the one the take-home pay below uses.
                 If Zdrowotne > PodatekHipotetyczny Then
                     Zdrowotne = PodatekHipotetyczny
                     lblZdrowotneInfo.Text = "! Ograniczone !"
                     lblZdrowotne.Text = Zdrowotne.ToString("n2")
+                    lblZdrowotneRazem.Text = Zdrowotne.ToString("n2")
+                    Double.TryParse(SpołeczneRazem + FunduszeRazem + Zdrowotne, RazemZUS)
+                    lblZUSRazem.Text = RazemZUS.ToString("n2")
                 Else
                     lblZdrowotneInfo.Text = ""
                 End If
@@ -450,6 +454,7 @@ Partial Public Class frmKalkulatorUmów
                 Else
                     Double.TryParse(0.5 * (Brutto - SumaSpolecznego), kup)
                     If kup + SumaDoLimitu < Limit Then
+                        lblInfoKup.Text = ""
                         Double.TryParse(SumaDoLimitu + kup, SumaKUP)
                         lblRazemKup.Text = SumaKUP.ToString("n2")
                     Else
@@ -496,6 +501,9 @@ Partial Public Class frmKalkulatorUmów
                 Zdrowotne = PodatekHipotetyczny
                 lblZdrowotneInfo.Text = "! Ograniczone !"
                 lblZdrowotne.Text = Zdrowotne.ToString("n2")
+                lblZdrowotneRazem.Text = Zdrowotne.ToString("n2")
+                Double.TryParse(SpołeczneRazem + FunduszeRazem + Zdrowotne, RazemZUS)
+                lblZUSRazem.Text = RazemZUS.ToString("n2")
             Else
                 lblZdrowotneInfo.Text = ""
             End If

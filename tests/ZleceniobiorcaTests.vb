@@ -179,6 +179,11 @@ Public Class ZleceniobiorcaTests
         Assert.Equal("0,00", okno.lblZdrowotneOdliczane.Text)
         Assert.Equal("26", okno.lblZaliczka.Text)
         Assert.False(okno.rdb20.Enabled)
+
+        Kliknij(okno.rdbStawka17)
+        Kliknij(okno.chbRyczałt)
+        Assert.True(okno.rdb20.Checked)
+        Assert.Equal("26,62", okno.lblKup.Text)
     End Sub
 
     <Fact>
