@@ -43,8 +43,8 @@ Partial Public Class frmKalkulatorUmów
             test = CStr(0)
         End If
 
-        ' Any numeric text below 200000 is accepted as the target net.
-        If (IsNumeric(test) AndAlso CDbl(test) < 200000) Then
+        ' Any numeric text from 0 to below 200000 is accepted as the target net.
+        If (IsNumeric(test) AndAlso CDbl(test) >= 0 AndAlso CDbl(test) < 200000) Then
             KwotaOczekiwana = CDbl(test)                                        ' przekonwertowanie tekstu na wartość liczbową
             txtBrutto.Text = CStr(0)
             BruttoToNetto()
@@ -443,15 +443,12 @@ Partial Public Class frmKalkulatorUmów
         chbOd01102019.Checked = True
 
         test = txtBrutto.Text
-        If IsNumeric(test) = True Then
-            If CDbl(test) = 2019 Then
-                chbOd01102019.Visible = True
-                chbOd01102019.Checked = True
-            Else
-                chbOd01102019.Visible = False
-                chbOd01102019.Checked = False
-            End If
+        If cmbRok.Text = "2019" Then
+            chbOd01102019.Visible = True
+            chbOd01102019.Checked = True
         Else
+            chbOd01102019.Visible = False
+            chbOd01102019.Checked = False
         End If
     End Sub
 
@@ -505,20 +502,19 @@ Partial Public Class frmKalkulatorUmów
             ' A year change clears the limit box, which resets the entered cost sum through
             ' LimitKUP.
             chbLimitKup.Checked = False
+        End If
 
-            ' The 1.10.2019 split and the under-26 option exist only for 2019. Other years hide
-            ' and clear both.
-            If cmbRok.Text = "2019" Then
-                chbOd01102019.Visible = True
-                chbOd01102019.Checked = True
-                chb26Lat.Visible = True
-            Else
-                chbOd01102019.Visible = False
-                chbOd01102019.Checked = False
-                chb26Lat.Visible = False
-                chb26Lat.Checked = False
-            End If
+        ' The 1.10.2019 split and the under-26 option exist only for 2019. Other years hide
+        ' and clear both, whatever the gross text holds.
+        If cmbRok.Text = "2019" Then
+            chbOd01102019.Visible = True
+            chbOd01102019.Checked = True
+            chb26Lat.Visible = True
         Else
+            chbOd01102019.Visible = False
+            chbOd01102019.Checked = False
+            chb26Lat.Visible = False
+            chb26Lat.Checked = False
         End If
 
         ' This recalculation runs whatever the gross text holds, not only when it is numeric.
@@ -562,10 +558,11 @@ Partial Public Class frmKalkulatorUmów
                     e.Handled = True
                 End If
             End If
-            ' Once two digits follow the separator, every key but backspace is refused wherever
-            ' the caret is. For example, "12,34" cannot become "112,34" without deleting first.
+            ' Once two digits follow the separator, a key typed after it is refused unless it
+            ' replaces a selection. The integer part can still be edited, so "12,34" can become
+            ' "112,34".
             If TxtB.Text.IndexOf(",") <> -1 Then ' jesli w tekscie pojawia się już znak "," to następne znaki moga być tylko 2
-                If TxtB.Text.Length >= TxtB.Text.IndexOf(",") + 3 Then
+                If TxtB.Text.Length >= TxtB.Text.IndexOf(",") + 3 And TxtB.SelectionStart > TxtB.Text.IndexOf(",") And TxtB.SelectionLength = 0 Then
                     e.Handled = True
                 End If
             End If
@@ -590,7 +587,7 @@ Partial Public Class frmKalkulatorUmów
                 End If
             End If
             If TxtB.Text.IndexOf(".") <> -1 Then ' jesli w tekscie pojawia się już znak "." to następne znaki moga być tylko 2
-                If TxtB.Text.Length >= TxtB.Text.IndexOf(".") + 3 Then
+                If TxtB.Text.Length >= TxtB.Text.IndexOf(".") + 3 And TxtB.SelectionStart > TxtB.Text.IndexOf(".") And TxtB.SelectionLength = 0 Then
                     e.Handled = True
                 End If
             End If

@@ -131,6 +131,10 @@ Public Class ZleceniobiorcaTests
     <Fact>
     Public Sub Rok2014OgraniczaPodstawęEmerytalnąIUkrywaOpcje2019()
         Dim okno = NoweOkno()
+        okno.cmbRok.SelectedIndex = 4
+        Assert.False(okno.chbOd01102019.Visible)
+        Assert.True(okno.rdbStawka18.Checked)
+
         okno.txtBrutto.Text = "150000"
 
         okno.cmbRok.SelectedIndex = 0
