@@ -1,5 +1,3 @@
-Imports Microsoft.VisualBasic.PowerPacks
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frmKalkulatorUmów
     Inherits System.Windows.Forms.Form

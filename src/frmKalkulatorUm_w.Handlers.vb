@@ -239,11 +239,11 @@ Partial Public Class frmKalkulatorUmów
     ''' <summary>
     ''' Resets gross to 0 and recalculates. Used after a refused net amount.
     ''' </summary>
-    Public Function Zerowanie()
+    Public Sub Zerowanie()
         txtBrutto.Text = CStr(0)
         Brutto = 0
         BruttoToNetto()
-    End Function
+    End Sub
     ''' <summary>
     ''' End stops the whole application at once without running further Visual Basic code, so
     ''' handlers tied to application shutdown are skipped.
@@ -360,7 +360,7 @@ Partial Public Class frmKalkulatorUmów
 
     End Sub
 
-    Public Function LimitKUP()
+    Public Sub LimitKUP()
 
         If chbLimitKup.Checked = True Then
             Dim Wartość As String
@@ -430,7 +430,7 @@ Partial Public Class frmKalkulatorUmów
             Else
             End If
         End If
-    End Function
+    End Sub
 
     Private Sub frmKalkulatorUmów_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 

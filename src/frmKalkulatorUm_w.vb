@@ -1,6 +1,6 @@
 Partial Public Class frmKalkulatorUmów
     Inherits System.Windows.Forms.Form
-    Public Function BruttoToNetto()
+    Public Sub BruttoToNetto()
         If txtBrutto.Text = "" Then
             Brutto = 0
         Else
@@ -535,7 +535,7 @@ Partial Public Class frmKalkulatorUmów
         txtNetto.Text = KwotaDoWypłaty.ToString("n2")
         Double.TryParse(txtNetto.Text, KwotaDoWypłaty)
 
-    End Function
+    End Sub
 
 
     Private Sub rdb20_Click(sender As System.Object, e As System.EventArgs) Handles rdb20.Click
