@@ -41,7 +41,6 @@ Partial Public Class frmKalkulatorUmów
     ''' </summary>
     Dim kup As Double
     Dim Dochód As Double
-    Dim KwotaZmniejszjąca As Double
     ''' <summary>
     ''' Unlike the Dim fields, Stawka is Public, so any code holding a reference to this form can
     ''' read or overwrite it.
@@ -50,7 +49,7 @@ Partial Public Class frmKalkulatorUmów
     Dim Brutto As Double
     Dim KwotaDoWypłaty As Double
     Dim KwotaOczekiwana As Double
-    Dim test As String
+    Dim WpisanaKwota As String
     Dim Emerytalne As Double
     Dim Rentowe As Double
     Dim Chorobowe As Double
@@ -81,7 +80,6 @@ Partial Public Class frmKalkulatorUmów
     Dim NarzutPracodawcy As Double
     Dim KosztyPracodawcy As Double
     Dim OgraniczenieRok As Double
-    Dim Ograniczenie250 As Double
     ''' <summary>
     ''' dblLimitKUP is Public, like Stawka, so other classes can read or set it through a reference
     ''' to this form.

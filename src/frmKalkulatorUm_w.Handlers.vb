@@ -35,17 +35,17 @@ Partial Public Class frmKalkulatorUmów
         ' loop runs and when the search gives up.
         Dim ilość As Integer = 0                                                ' zmienna sprawdzajaca ilość obiegów pętli
 
-        test = InputBox("Podaj kwotę wynagrodzenia netto:", "Wynagrodzenie netto")
+        WpisanaKwota = InputBox("Podaj kwotę wynagrodzenia netto:", "Wynagrodzenie netto")
 
         ' InputBox returns an empty string on Cancel. Turning it into 0 lets Cancel pass the check
         ' below, so the search runs with a target of 0.
-        If (test = "") Then
-            test = CStr(0)
+        If (WpisanaKwota = "") Then
+            WpisanaKwota = CStr(0)
         End If
 
         ' Any numeric text from 0 to below 200000 is accepted as the target net.
-        If (IsNumeric(test) AndAlso CDbl(test) >= 0 AndAlso CDbl(test) < 200000) Then
-            KwotaOczekiwana = CDbl(test)                                        ' przekonwertowanie tekstu na wartość liczbową
+        If (IsNumeric(WpisanaKwota) AndAlso CDbl(WpisanaKwota) >= 0 AndAlso CDbl(WpisanaKwota) < 200000) Then
+            KwotaOczekiwana = CDbl(WpisanaKwota)                                ' przekonwertowanie tekstu na wartość liczbową
             txtBrutto.Text = CStr(0)
             BruttoToNetto()
 
@@ -253,31 +253,31 @@ Partial Public Class frmKalkulatorUmów
     End Sub
 
     Private Sub chbChorobowe_Click(sender As System.Object, e As System.EventArgs) Handles chbChorobowe.Click
-        test = txtBrutto.Text
-        If IsNumeric(test) = True Then
+        WpisanaKwota = txtBrutto.Text
+        If IsNumeric(WpisanaKwota) = True Then
             BruttoToNetto()
         Else
         End If
     End Sub
 
     Private Sub chbSpołeczne_Click(sender As System.Object, e As System.EventArgs) Handles chbSpołeczne.Click
-        test = txtBrutto.Text
-        If IsNumeric(test) = True Then
+        WpisanaKwota = txtBrutto.Text
+        If IsNumeric(WpisanaKwota) = True Then
             BruttoToNetto()
         Else
         End If
     End Sub
 
     Private Sub chbZdrowotne_Click(sender As System.Object, e As System.EventArgs) Handles chbZdrowotne.Click
-        test = txtBrutto.Text
-        If IsNumeric(test) = True Then
+        WpisanaKwota = txtBrutto.Text
+        If IsNumeric(WpisanaKwota) = True Then
             BruttoToNetto()
         Else
         End If
     End Sub
     Private Sub chbRyczałt_Click(sender As System.Object, e As System.EventArgs) Handles chbRyczałt.Click
         If chbRyczałt.Checked = True Then
-            test = txtBrutto.Text
+            WpisanaKwota = txtBrutto.Text
             lblSumaKUP.Visible = False
             lblWprowadzoneKup.Visible = False
             lblSumaKupText.Visible = False
@@ -298,9 +298,9 @@ Partial Public Class frmKalkulatorUmów
             End If
         End If
 
-        ' When the box is unchecked, test is not refreshed from txtBrutto. Its earlier value
+        ' When the box is unchecked, WpisanaKwota is not refreshed from txtBrutto. Its earlier value
         ' decides whether the cost buttons are reset and the result recalculated.
-        If IsNumeric(test) = True Then
+        If IsNumeric(WpisanaKwota) = True Then
             ' A value of 1 or below selects 20% costs, anything higher selects 50%. The value is
             ' always reset to 0 after use.
             If Zaznaczony <= 1 Then
@@ -354,7 +354,7 @@ Partial Public Class frmKalkulatorUmów
     ''' This runs on every change, including changes made in code by the lump-sum, year and LimitKUP
     ''' paths. Checking the box from code therefore opens the input dialog.
     ''' </summary>
-    Private Sub chbLimitKup_CheckChenged(sender As System.Object, e As System.EventArgs) Handles chbLimitKup.CheckedChanged
+    Private Sub chbLimitKup_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chbLimitKup.CheckedChanged
 
         LimitKUP()
 
@@ -402,7 +402,7 @@ Partial Public Class frmKalkulatorUmów
                     SumaKUP = CDbl(Format((SumaDoLimitu + kup), "0.00"))
                     lblRazemKup.Text = Format(SumaKUP, "0.00")
 
-                    If IsNumeric(test) = True Then
+                    If IsNumeric(WpisanaKwota) = True Then
                         BruttoToNetto()
                     Else
                     End If
@@ -411,7 +411,7 @@ Partial Public Class frmKalkulatorUmów
                 ' Non-numeric text clears the box. That runs LimitKUP again on the unchecked path
                 ' before the recalculation below.
                 chbLimitKup.Checked = False
-                If IsNumeric(test) = True Then
+                If IsNumeric(WpisanaKwota) = True Then
                     BruttoToNetto()
                 Else
                 End If
@@ -425,7 +425,7 @@ Partial Public Class frmKalkulatorUmów
             lblRazemKup.Visible = False
             ' The info text is cleared only while kup stays within dblLimitKUP.
             If kup <= dblLimitKUP Then lblInfoKup.Text = ""
-            If IsNumeric(test) = True Then
+            If IsNumeric(WpisanaKwota) = True Then
                 BruttoToNetto()
             Else
             End If
@@ -442,7 +442,7 @@ Partial Public Class frmKalkulatorUmów
         ' Raises chbOd01102019_CheckedChanged, which enables the 17% options and recalculates.
         chbOd01102019.Checked = True
 
-        test = txtBrutto.Text
+        WpisanaKwota = txtBrutto.Text
         If cmbRok.Text = "2019" Then
             chbOd01102019.Visible = True
             chbOd01102019.Checked = True
@@ -452,9 +452,9 @@ Partial Public Class frmKalkulatorUmów
         End If
     End Sub
 
-    Private Sub nmrStopa_ValueChanged1(sender As System.Object, e As System.EventArgs) Handles nmrStopa.ValueChanged
-        test = txtBrutto.Text
-        If IsNumeric(test) = True Then
+    Private Sub nmrStopa_ValueChanged(sender As System.Object, e As System.EventArgs) Handles nmrStopa.ValueChanged
+        WpisanaKwota = txtBrutto.Text
+        If IsNumeric(WpisanaKwota) = True Then
             BruttoToNetto()
         Else
         End If
@@ -472,8 +472,8 @@ Partial Public Class frmKalkulatorUmów
             chbFunduszPracy.Text = "TAK"
         End If
 
-        test = txtBrutto.Text
-        If IsNumeric(test) = True Then
+        WpisanaKwota = txtBrutto.Text
+        If IsNumeric(WpisanaKwota) = True Then
             BruttoToNetto()
         Else
         End If
@@ -487,8 +487,8 @@ Partial Public Class frmKalkulatorUmów
             chbFundGwarŚwiadPrac.Text = "TAK"
         End If
 
-        test = txtBrutto.Text
-        If IsNumeric(test) = True Then
+        WpisanaKwota = txtBrutto.Text
+        If IsNumeric(WpisanaKwota) = True Then
             BruttoToNetto()
         Else
         End If
@@ -497,8 +497,8 @@ Partial Public Class frmKalkulatorUmów
 
     Private Sub cmbRok_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbRok.SelectedIndexChanged
 
-        test = txtBrutto.Text
-        If IsNumeric(test) = True Then
+        WpisanaKwota = txtBrutto.Text
+        If IsNumeric(WpisanaKwota) = True Then
             ' A year change clears the limit box, which resets the entered cost sum through
             ' LimitKUP.
             chbLimitKup.Checked = False
@@ -531,7 +531,7 @@ Partial Public Class frmKalkulatorUmów
         frmWydruk.Show()
     End Sub
 
-    Private Sub txtText_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) _
+    Private Sub txtBrutto_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) _
     Handles txtBrutto.KeyPress
         Dim Separator As String = System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
         Dim TxtB As TextBox = DirectCast(sender, TextBox)
@@ -623,7 +623,7 @@ Partial Public Class frmKalkulatorUmów
     ''' One handler serves all four rate buttons. Stawka follows whichever is checked, and if none
     ''' is checked it keeps its last value. No recalculation happens here.
     ''' </summary>
-    Private Sub rdbStawka1775_CheckedChanged(sender As Object, e As EventArgs) Handles rdbStawka1775.CheckedChanged, rdbStawka32.CheckedChanged, rdbStawka17.CheckedChanged, rdbStawka18.CheckedChanged
+    Private Sub rdbStawka_CheckedChanged(sender As Object, e As EventArgs) Handles rdbStawka1775.CheckedChanged, rdbStawka32.CheckedChanged, rdbStawka17.CheckedChanged, rdbStawka18.CheckedChanged
         If rdbStawka1775.Checked = True Then Stawka = 0.1775
         If rdbStawka17.Checked = True Then Stawka = 0.17
         If rdbStawka18.Checked = True Then Stawka = 0.18

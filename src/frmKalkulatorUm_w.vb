@@ -547,8 +547,8 @@ Partial Public Class frmKalkulatorUmów
         lblWprowadzoneKup.Visible = False
         lblSumaKupText.Visible = False
         lblRazemKup.Visible = False
-        test = txtBrutto.Text
-        If IsNumeric(test) = True Then
+        WpisanaKwota = txtBrutto.Text
+        If IsNumeric(WpisanaKwota) = True Then
             BruttoToNetto()
         Else
 
@@ -558,8 +558,8 @@ Partial Public Class frmKalkulatorUmów
     Private Sub rdb50_Click(sender As System.Object, e As System.EventArgs) Handles rdb50.Click
         Zaznaczony = 2
         chbLimitKup.Enabled = True
-        test = txtBrutto.Text
-        If IsNumeric(test) = True Then
+        WpisanaKwota = txtBrutto.Text
+        If IsNumeric(WpisanaKwota) = True Then
             BruttoToNetto()
         Else
 
@@ -580,8 +580,8 @@ Partial Public Class frmKalkulatorUmów
 
 
     Private Sub txtBrutto_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtBrutto.TextChanged
-        test = txtBrutto.Text
-        If IsNumeric(test) Then
+        WpisanaKwota = txtBrutto.Text
+        If IsNumeric(WpisanaKwota) Then
             ' Zaznaczony remembers the cost option from the last calculation, because the
             ' flat-rate path unchecks both radio buttons. 0 (nothing recorded yet) and 1 restore
             ' 20%, and 2 restores 50%. It is reset here and set again inside BruttoToNetto.
@@ -607,9 +607,9 @@ Partial Public Class frmKalkulatorUmów
     End Sub
 
     Private Sub rdbStawka1775_Click(sender As System.Object, e As System.EventArgs) Handles rdbStawka1775.Click
-        ' test holds the amount text from the last TextChanged or cost-option click, not
+        ' WpisanaKwota holds the amount text from the last TextChanged or cost-option click, not
         ' necessarily the current text.
-        If IsNumeric(test) = True Then
+        If IsNumeric(WpisanaKwota) = True Then
             If rdbStawka1775.Checked = True Then
                 ' Stawka is set only in these handlers, not inside BruttoToNetto, so until a rate
                 ' is clicked it keeps its previous value.
@@ -622,7 +622,7 @@ Partial Public Class frmKalkulatorUmów
     End Sub
 
     Private Sub rdbStawka17_Click(sender As System.Object, e As System.EventArgs) Handles rdbStawka17.Click
-        If IsNumeric(test) = True Then
+        If IsNumeric(WpisanaKwota) = True Then
             If rdbStawka17.Checked = True Then
                 Stawka = 0.17
                 BruttoToNetto()
@@ -633,7 +633,7 @@ Partial Public Class frmKalkulatorUmów
     End Sub
 
     Private Sub rdbStawka18_Click(sender As System.Object, e As System.EventArgs) Handles rdbStawka18.Click
-        If IsNumeric(test) = True Then
+        If IsNumeric(WpisanaKwota) = True Then
             If rdbStawka18.Checked = True Then
                 Stawka = 0.18
                 BruttoToNetto()
@@ -643,7 +643,7 @@ Partial Public Class frmKalkulatorUmów
     End Sub
 
     Private Sub rdbStawka32_Click(sender As System.Object, e As System.EventArgs) Handles rdbStawka32.Click
-        If IsNumeric(test) = True Then
+        If IsNumeric(WpisanaKwota) = True Then
             If rdbStawka32.Checked = True Then
                 Stawka = 0.32
                 BruttoToNetto()
