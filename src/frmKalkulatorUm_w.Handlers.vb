@@ -40,13 +40,13 @@ Partial Public Class frmKalkulatorUmów
         ' InputBox returns an empty string on Cancel. Turning it into 0 lets Cancel pass the check
         ' below, so the search runs with a target of 0.
         If (WpisanaKwota = "") Then
-            WpisanaKwota = CStr(0)
+            WpisanaKwota = "0"
         End If
 
         ' Any numeric text from 0 to below 200000 is accepted as the target net.
         If (IsNumeric(WpisanaKwota) AndAlso CDbl(WpisanaKwota) >= 0 AndAlso CDbl(WpisanaKwota) < 200000) Then
             KwotaOczekiwana = CDbl(WpisanaKwota)                                ' przekonwertowanie tekstu na wartość liczbową
-            txtBrutto.Text = CStr(0)
+            txtBrutto.Text = "0"
             BruttoToNetto()
 
             ' The search runs until net pay is within 0.001 of the target. Each pass moves gross
@@ -240,7 +240,7 @@ Partial Public Class frmKalkulatorUmów
     ''' Resets gross to 0 and recalculates. Used after a refused net amount.
     ''' </summary>
     Public Sub Zerowanie()
-        txtBrutto.Text = CStr(0)
+        txtBrutto.Text = "0"
         Brutto = 0
         BruttoToNetto()
     End Sub
@@ -363,14 +363,12 @@ Partial Public Class frmKalkulatorUmów
     Public Sub LimitKUP()
 
         If chbLimitKup.Checked = True Then
-            Dim Wartość As String
-
-            Wartość = InputBox("Podaj sumę dotychczasowych 50% kosztów uzyskania przychodu z poprzednich umów pracownika, których wartość wliczana jest do limitu KUP:", "Ograniczenie 50%-KUP do limitu")
+            Dim Wartość As String = InputBox("Podaj sumę dotychczasowych 50% kosztów uzyskania przychodu z poprzednich umów pracownika, których wartość wliczana jest do limitu KUP:", "Ograniczenie 50%-KUP do limitu")
 
             ' Empty input or Cancel becomes 0. The range check below refuses 0, so the user gets
             ' the message and the box is cleared.
             If Wartość = "" Then
-                Wartość = CStr(0)
+                Wartość = "0"
             Else
             End If
 
@@ -379,7 +377,7 @@ Partial Public Class frmKalkulatorUmów
                 ' The accepted range is above 0 and at most dblLimitKUP. Refused values leave
                 ' SumaDoLimitu at 0.
                 If SumaDoLimitu > dblLimitKUP Or SumaDoLimitu <= 0 Then
-                    MsgBox("Suma dotychczasowych 50%-kosztów uzyskania przychodów musi być większa od 0 ale nie większa od " & CStr(dblLimitKUP) & " zł")
+                    MsgBox("Suma dotychczasowych 50%-kosztów uzyskania przychodów musi być większa od 0 ale nie większa od " & dblLimitKUP & " zł")
                     ' Clearing the box re-enters LimitKUP through the unchecked branch, which
                     ' hides the labels and recalculates.
                     chbLimitKup.Checked = False
@@ -544,7 +542,7 @@ Partial Public Class frmKalkulatorUmów
         If Separator = "," Then
             If e.KeyChar = "." Then e.KeyChar = ","c
             ' A second separator is refused.
-            If e.KeyChar = "," And TryCast(sender, TextBox).Text.Contains(",") Then e.Handled = True
+            If e.KeyChar = "," And TxtB.Text.Contains(",") Then e.Handled = True
             If e.KeyChar = "," And TxtB.SelectionStart = 0 Then e.Handled = True 'blokuje przecinek na "zerowej" pozycji
             If e.KeyChar = "0" And TxtB.SelectionStart = 1 Then ' blokuje pierwsze zero z serii zer (00000...)
                 If Strings.Left(TxtB.Text, 1) = "0" Then
@@ -574,7 +572,7 @@ Partial Public Class frmKalkulatorUmów
             End If
         Else
             If e.KeyChar = "," Then e.KeyChar = "."c
-            If e.KeyChar = "." And TryCast(sender, TextBox).Text.Contains(".") Then e.Handled = True
+            If e.KeyChar = "." And TxtB.Text.Contains(".") Then e.Handled = True
             If e.KeyChar = "." And TxtB.SelectionStart = 0 Then e.Handled = True 'blokuje przecinek na "zerowej" pozycji
             If e.KeyChar = "0" And TxtB.SelectionStart = 1 Then ' blokuje pierwsze zero z serii zer (00000...)
                 If Strings.Left(TxtB.Text, 1) = "0" Then

@@ -56,7 +56,7 @@ Partial Public Class frmKalkulatorUmów
             ' The cap compares this single amount with the yearly limit. For example, Brutto
             ' 150000 in the first year gives base 112380 and pension 112380 × 9.76% = 10968.29.
             If Brutto <= OgraniczenieRok Then
-                Double.TryParse(Brutto * 0.0976, Emerytalne)
+                Emerytalne = Brutto * 0.0976
                 lblPodstawaER.Text = Brutto.ToString("n2")
                 lblPodstawaERPracodawcy.Text = Brutto.ToString("n2")
                 lblOgraniczone2.Text = ""
@@ -64,7 +64,7 @@ Partial Public Class frmKalkulatorUmów
                 lblOgraniczona1.Text = ""
                 lblOgraniczona4.Text = ""
             Else
-                Double.TryParse(OgraniczenieRok * 0.0976, Emerytalne)
+                Emerytalne = OgraniczenieRok * 0.0976
                 lblPodstawaER.Text = OgraniczenieRok.ToString("n2")
                 lblPodstawaERPracodawcy.Text = OgraniczenieRok.ToString("n2")
                 lblOgraniczone2.Text = "! Ograniczona !"
@@ -84,11 +84,11 @@ Partial Public Class frmKalkulatorUmów
             ' Disability is 1.5% from the employee and 6.5% from the employer, on the same capped
             ' base.
             If Brutto <= OgraniczenieRok Then
-                Double.TryParse(Brutto * 0.015, Rentowe)
-                Double.TryParse(Brutto * 0.065, RentowePracodawcy)
+                Rentowe = Brutto * 0.015
+                RentowePracodawcy = Brutto * 0.065
             Else
-                Double.TryParse(OgraniczenieRok * 0.015, Rentowe)
-                Double.TryParse(OgraniczenieRok * 0.065, RentowePracodawcy)
+                Rentowe = OgraniczenieRok * 0.015
+                RentowePracodawcy = OgraniczenieRok * 0.065
             End If
             lblRentowe.Text = Rentowe.ToString("n2")
             Double.TryParse(lblRentowe.Text, Rentowe)
@@ -96,9 +96,8 @@ Partial Public Class frmKalkulatorUmów
             lblRentowePracod.Text = RentowePracodawcy.ToString("n2")
             Double.TryParse(lblRentowePracod.Text, RentowePracodawcy)
 
-            Dim BrutDoChor As Double = 0
+            Dim BrutDoChor As Double = Brutto
             Dim BrutLimit As Double = 0
-            BrutDoChor = Brutto
             ' This is the monthly cap on the sickness base per year. BrutLimit starts at 0, so
             ' with no year selected and sickness ticked the sickness base becomes 0.
             Select Case cmbRok.SelectedIndex
@@ -124,7 +123,7 @@ Partial Public Class frmKalkulatorUmów
 
             If chbChorobowe.Checked = True Then
                 chbChorobowe.Text = "TAK"
-                Double.TryParse(BrutDoChor * 0.0245, Chorobowe)
+                Chorobowe = BrutDoChor * 0.0245
                 lblPodstawaChoroba.Text = BrutDoChor.ToString("n2")
                 lblChorobowe.Text = Chorobowe.ToString("n2")
                 Double.TryParse(lblChorobowe.Text, Chorobowe)
@@ -138,10 +137,10 @@ Partial Public Class frmKalkulatorUmów
 
             ' The numeric field holds a percentage, rounded to 2 decimals before use. For example,
             ' 1.67 on 1000 gives 16.70.
-            Double.TryParse(nmrStopa.Value, StawkaWypadkowa)
+            StawkaWypadkowa = nmrStopa.Value
             Double.TryParse(Format(StawkaWypadkowa, "0.00"), StawkaWypadkowa)
             lblWypadkoweTekst.Text = "Ubezpieczenie wypadkowe " & StawkaWypadkowa & "%"
-            Double.TryParse(StawkaWypadkowa / 100 * Brutto, Wypadkowe)
+            Wypadkowe = StawkaWypadkowa / 100 * Brutto
             'Wypadkowe: pracodawca
             lblPodstawaWypadkowaPracodawcy.Text = Brutto.ToString("n2")
             lblWypadkowe.Text = Wypadkowe.ToString("n2")
@@ -151,7 +150,7 @@ Partial Public Class frmKalkulatorUmów
             lblPodstawaFunduszy.Text = Brutto.ToString("n2")
             ' Labour Fund 2.45% and FGŚP 0.1% are employer charges on the uncapped gross.
             If chbFunduszPracy.Checked = True Then
-                Double.TryParse(Brutto * 0.0245, FunduszPracy)
+                FunduszPracy = Brutto * 0.0245
             Else
                 FunduszPracy = 0
             End If
@@ -159,7 +158,7 @@ Partial Public Class frmKalkulatorUmów
             Double.TryParse(lblFunduszPracy.Text, FunduszPracy)
 
             If chbFundGwarŚwiadPrac.Checked = True Then
-                Double.TryParse(Brutto * 0.001, FunduszGŚP)
+                FunduszGŚP = Brutto * 0.001
             Else
                 FunduszGŚP = 0
             End If
@@ -188,18 +187,18 @@ Partial Public Class frmKalkulatorUmów
             FunduszGŚP = 0
             lblFGŚP.Text = FunduszGŚP.ToString("n2")
         End If
-        Double.TryParse(FunduszGŚP + FunduszPracy, FunduszeRazem)
+        FunduszeRazem = FunduszGŚP + FunduszPracy
         lblFunduszeRazem.Text = FunduszeRazem.ToString("n2")
         Double.TryParse(lblFunduszeRazem.Text, FunduszeRazem)
 
         'Suma składek
         '   Suma składki pracownika
-        Double.TryParse(Emerytalne + Rentowe + Chorobowe, SumaSpolecznego)
+        SumaSpolecznego = Emerytalne + Rentowe + Chorobowe
         lblSumaSpolecznego.Text = SumaSpolecznego.ToString("n2")
         Double.TryParse(lblSumaSpolecznego.Text, SumaSpolecznego)
 
         '   Suma zobowiązań pracodawcy
-        Double.TryParse(Emerytalne + RentowePracodawcy + Wypadkowe, SumaSpołecznegoPracodawcy)
+        SumaSpołecznegoPracodawcy = Emerytalne + RentowePracodawcy + Wypadkowe
         lblSumaSpołecznychPracod.Text = SumaSpołecznegoPracodawcy.ToString("n2")
         Double.TryParse(lblSumaSpołecznychPracod.Text, SumaSpołecznegoPracodawcy)
 
@@ -208,10 +207,10 @@ Partial Public Class frmKalkulatorUmów
             lblZdrowotneTakNie.Text = "TAK"
             ' The health base is gross minus the employee's social contributions. For example,
             ' 1000 with all three ticked gives 1000 − 137.10 = 862.90 and health 77.66.
-            Double.TryParse(Brutto - SumaSpolecznego, PodstawaZdrowotnego)
+            PodstawaZdrowotnego = Brutto - SumaSpolecznego
             lblPodstawaZdrowotnego.Text = PodstawaZdrowotnego.ToString("n2")
             Double.TryParse(lblPodstawaZdrowotnego.Text, PodstawaZdrowotnego)
-            Double.TryParse(PodstawaZdrowotnego * 0.09, Zdrowotne)
+            Zdrowotne = PodstawaZdrowotnego * 0.09
             lblZdrowotne.Text = Zdrowotne.ToString("n2")
             Double.TryParse(lblZdrowotne.Text, Zdrowotne)
         Else
@@ -223,25 +222,25 @@ Partial Public Class frmKalkulatorUmów
         End If
 
         ' Pension appears in both sums, so this total counts it twice, once per side.
-        Double.TryParse(SumaSpolecznego + SumaSpołecznegoPracodawcy, SpołeczneRazem)
+        SpołeczneRazem = SumaSpolecznego + SumaSpołecznegoPracodawcy
         lblSpoleczneRazem.Text = SpołeczneRazem.ToString("n2")
 
         'Zatrudnienie
         lblZdrowotneRazem.Text = Zdrowotne.ToString("n2")
         lblSumaFunduszy.Text = FunduszeRazem.ToString("n2")
 
-        Double.TryParse(SpołeczneRazem + FunduszeRazem + Zdrowotne, RazemZUS)
+        RazemZUS = SpołeczneRazem + FunduszeRazem + Zdrowotne
         lblZUSRazem.Text = RazemZUS.ToString("n2")
 
 
         lblBruttoRazem.Text = Brutto.ToString("n2")
 
         'Koszty ogólne pracodawcy
-        Double.TryParse(SumaSpołecznegoPracodawcy + FunduszeRazem, NarzutPracodawcy)
+        NarzutPracodawcy = SumaSpołecznegoPracodawcy + FunduszeRazem
         lblNarzutRazem.Text = NarzutPracodawcy.ToString("n2")
         ' Employer cost is gross plus employer social contributions and funds. Health and tax come
         ' out of the employee's pay.
-        Double.TryParse(Brutto + NarzutPracodawcy, KosztyPracodawcy)
+        KosztyPracodawcy = Brutto + NarzutPracodawcy
         lblKosztyRazem.Text = KosztyPracodawcy.ToString("n2")
 
 
@@ -277,11 +276,11 @@ Partial Public Class frmKalkulatorUmów
                     PodatekDochodowy = 0
                     lblZaliczkaInfo.Text = "! Ograniczona !"
                 Else
-                    Double.TryParse(Dochód * Stawka, PodatekDochodowy)
+                    PodatekDochodowy = Dochód * Stawka
                     lblZaliczkaInfo.Text = ""
                 End If
 
-                Double.TryParse(Dochód * Stawka, PodatekHipotetyczny)
+                PodatekHipotetyczny = Dochód * Stawka
                 lblPodatekDochodowy.Text = PodatekDochodowy.ToString("n2")
                 lblPodatekHipotetyczny.Text = PodatekHipotetyczny.ToString("n2")
                 Double.TryParse(lblPodatekDochodowy.Text, PodatekDochodowy)
@@ -300,7 +299,6 @@ Partial Public Class frmKalkulatorUmów
                 rdb20.Enabled = True
                 rdb50.Enabled = True
                 If rdb50.Checked = True Then chbLimitKup.Enabled = True
-                Zaznaczony = 0
                 'Szukanie zaznaczonych lub niezaznaczonych radio buttonów
                 If rdb20.Checked = True Then
                     Zaznaczony = 1
@@ -313,37 +311,37 @@ Partial Public Class frmKalkulatorUmów
                     chbLimitKup.Checked = False
                     lblInfoKup.Text = ""
                     ' Costs are 20% of gross less employee social: 0.2 × 862.90 = 172.58.
-                    Double.TryParse(0.2 * (Brutto - SumaSpolecznego), kup)
+                    kup = 0.2 * (Brutto - SumaSpolecznego)
                     lblKup.Text = kup.ToString("n2")
                     Double.TryParse(lblKup.Text, kup)
                 Else
                     If chbLimitKup.Checked = False Then
-                        Double.TryParse(0.5 * (Brutto - SumaSpolecznego), kup)
+                        kup = 0.5 * (Brutto - SumaSpolecznego)
                         Double.TryParse(Format(kup, "0.00"), kup)
                         ' Without the cumulative option, the 50% costs of this contract alone are
                         ' capped at Limit.
                         If kup > Limit Then
-                            Double.TryParse(Limit, kup)
+                            kup = Limit
                             lblInfoKup.Text = "! Ograniczone !"
                         Else
                             lblInfoKup.Text = ""
                         End If
                     Else
-                        Double.TryParse(0.5 * (Brutto - SumaSpolecznego), kup)
+                        kup = 0.5 * (Brutto - SumaSpolecznego)
                         Double.TryParse(Format(kup, "0.00"), kup)
                         ' SumaDoLimitu is added to this contract's costs and the pair may not pass
                         ' Limit. For example, Limit 85528, SumaDoLimitu 80000 and computed 10000
                         ' give costs of 5528.
                         If kup + SumaDoLimitu < Limit Then
                             lblInfoKup.Text = ""
-                            Double.TryParse(SumaDoLimitu + kup, SumaKUP)
+                            SumaKUP = SumaDoLimitu + kup
                             lblRazemKup.Text = SumaKUP.ToString("n2")
                             Double.TryParse(lblRazemKup.Text, SumaKUP)
                         Else
                             lblInfoKup.Text = "! Ograniczone !"
-                            Double.TryParse(Limit - SumaDoLimitu, kup)
+                            kup = Limit - SumaDoLimitu
                             Double.TryParse(Format(kup, "0.00"), kup)
-                            Double.TryParse(SumaDoLimitu + kup, SumaKUP)
+                            SumaKUP = SumaDoLimitu + kup
                             lblRazemKup.Text = SumaKUP.ToString("n2")
                             Double.TryParse(lblRazemKup.Text, SumaKUP)
                         End If
@@ -354,7 +352,7 @@ Partial Public Class frmKalkulatorUmów
 
                 ' Income is rounded to whole zloty and floored at 0 before tax is worked out. For
                 ' example, 862.90 − 172.58 = 690.32 gives 690.
-                Double.TryParse(Brutto - SumaSpolecznego - kup, Dochód)
+                Dochód = Brutto - SumaSpolecznego - kup
                 Double.TryParse(Format(Dochód, "0"), Dochód)
                 If Dochód < 0 Then Dochód = 0 Else
                     lblDochód.Text = Dochód.ToString("n0")
@@ -365,13 +363,13 @@ Partial Public Class frmKalkulatorUmów
                     PodatekDochodowy = 0
                     lblZaliczkaInfo.Text = "! Ograniczona !"
                 Else
-                    Double.TryParse(Stawka * Dochód, PodatekDochodowy)
+                    PodatekDochodowy = Stawka * Dochód
                     lblZaliczkaInfo.Text = ""
                 End If
 
                 ' The hypothetical tax ignores the under-26 relief, so the health caps below still
                 ' apply when PodatekDochodowy is 0.
-                Double.TryParse(Stawka * Dochód, PodatekHipotetyczny)
+                PodatekHipotetyczny = Stawka * Dochód
                 Double.TryParse(Format(PodatekDochodowy, "0.00"), PodatekDochodowy)
                 Double.TryParse(Format(PodatekHipotetyczny, "0.00"), PodatekHipotetyczny)
                 If PodatekDochodowy < 0 Then PodatekDochodowy = 0 Else
@@ -383,7 +381,7 @@ Partial Public Class frmKalkulatorUmów
 
                 ' The deductible part of health is 7.75% of the health base, so 862.90 gives
                 ' 66.87.
-                Double.TryParse(PodstawaZdrowotnego * 0.0775, ZdrowotneOdliczane)
+                ZdrowotneOdliczane = PodstawaZdrowotnego * 0.0775
                 lblZdrowotneOdliczane.Text = ZdrowotneOdliczane.ToString("n2")
                 Double.TryParse(lblZdrowotneOdliczane.Text, ZdrowotneOdliczane)
 
@@ -395,7 +393,7 @@ Partial Public Class frmKalkulatorUmów
                     lblZdrowotneInfo.Text = "! Ograniczone !"
                     lblZdrowotne.Text = Zdrowotne.ToString("n2")
                     lblZdrowotneRazem.Text = Zdrowotne.ToString("n2")
-                    Double.TryParse(SpołeczneRazem + FunduszeRazem + Zdrowotne, RazemZUS)
+                    RazemZUS = SpołeczneRazem + FunduszeRazem + Zdrowotne
                     lblZUSRazem.Text = RazemZUS.ToString("n2")
                 Else
                     lblZdrowotneInfo.Text = ""
@@ -419,12 +417,11 @@ Partial Public Class frmKalkulatorUmów
                 ' The advance is tax minus deductible health, rounded to whole zloty by the n0
                 ' round-trip. For example, at 17%, 690 × 0.17 = 117.30, less 66.87 gives 50.43,
                 ' shown as 50.
-                Double.TryParse(PodatekDochodowy - ZdrowotneOdliczane, Zaliczka)
+                Zaliczka = PodatekDochodowy - ZdrowotneOdliczane
                 lblZaliczka.Text = Zaliczka.ToString("n0")
                 Double.TryParse(lblZaliczka.Text, Zaliczka)
             End If
         Else
-            Zaznaczony = 0
             'Szukanie zaznaczonych lub niezaznaczonych radio buttonów
             If rdb20.Checked = True Then
                 Zaznaczony = 1
@@ -438,12 +435,12 @@ Partial Public Class frmKalkulatorUmów
             If rdb20.Checked = True Then
                 chbLimitKup.Checked = False
                 lblInfoKup.Text = ""
-                Double.TryParse(0.2 * (Brutto - SumaSpolecznego), kup)
+                kup = 0.2 * (Brutto - SumaSpolecznego)
                 lblKup.Text = kup.ToString("n2")
                 Double.TryParse(lblKup.Text, kup)
             Else
                 If chbLimitKup.Checked = False Then
-                    Double.TryParse(0.5 * (Brutto - SumaSpolecznego), kup)
+                    kup = 0.5 * (Brutto - SumaSpolecznego)
                     Double.TryParse(Format(kup, "0.00"), kup)
                     If kup > Limit Then
                         Double.TryParse(Format(Limit, "0.00"), kup)
@@ -452,15 +449,15 @@ Partial Public Class frmKalkulatorUmów
                         lblInfoKup.Text = ""
                     End If
                 Else
-                    Double.TryParse(0.5 * (Brutto - SumaSpolecznego), kup)
+                    kup = 0.5 * (Brutto - SumaSpolecznego)
                     If kup + SumaDoLimitu < Limit Then
                         lblInfoKup.Text = ""
-                        Double.TryParse(SumaDoLimitu + kup, SumaKUP)
+                        SumaKUP = SumaDoLimitu + kup
                         lblRazemKup.Text = SumaKUP.ToString("n2")
                     Else
                         lblInfoKup.Text = "! Ograniczone !"
                         kup = Limit - SumaDoLimitu
-                        Double.TryParse(SumaDoLimitu + kup, SumaKUP)
+                        SumaKUP = SumaDoLimitu + kup
                         lblRazemKup.Text = SumaKUP.ToString("n2")
                     End If
                 End If
@@ -468,7 +465,7 @@ Partial Public Class frmKalkulatorUmów
                 Double.TryParse(lblKup.Text, kup)
             End If
 
-            Double.TryParse(Brutto - SumaSpolecznego - kup, Dochód)
+            Dochód = Brutto - SumaSpolecznego - kup
             Double.TryParse(Format(Dochód, "0"), Dochód)
             If Dochód < 0 Then Dochód = 0 Else
                 lblDochód.Text = Dochód.ToString("n0")
@@ -479,11 +476,11 @@ Partial Public Class frmKalkulatorUmów
                 PodatekDochodowy = 0
                 lblZaliczkaInfo.Text = "! Ograniczona !"
             Else
-                Double.TryParse(Stawka * Dochód, PodatekDochodowy)
+                PodatekDochodowy = Stawka * Dochód
                 lblZaliczkaInfo.Text = ""
             End If
 
-            Double.TryParse(Stawka * Dochód, PodatekHipotetyczny)
+            PodatekHipotetyczny = Stawka * Dochód
             Double.TryParse(Format(PodatekDochodowy, "0.00"), PodatekDochodowy)
             Double.TryParse(Format(PodatekHipotetyczny, "0.00"), PodatekHipotetyczny)
             If PodatekDochodowy < 0 Then PodatekDochodowy = 0 Else
@@ -493,7 +490,7 @@ Partial Public Class frmKalkulatorUmów
             Double.TryParse(lblPodatekDochodowy.Text, PodatekDochodowy)
             Double.TryParse(lblPodatekHipotetyczny.Text, PodatekHipotetyczny)
 
-            Double.TryParse(PodstawaZdrowotnego * 0.0775, ZdrowotneOdliczane)
+            ZdrowotneOdliczane = PodstawaZdrowotnego * 0.0775
             lblZdrowotneOdliczane.Text = ZdrowotneOdliczane.ToString("n2")
             Double.TryParse(lblZdrowotneOdliczane.Text, ZdrowotneOdliczane)
 
@@ -502,7 +499,7 @@ Partial Public Class frmKalkulatorUmów
                 lblZdrowotneInfo.Text = "! Ograniczone !"
                 lblZdrowotne.Text = Zdrowotne.ToString("n2")
                 lblZdrowotneRazem.Text = Zdrowotne.ToString("n2")
-                Double.TryParse(SpołeczneRazem + FunduszeRazem + Zdrowotne, RazemZUS)
+                RazemZUS = SpołeczneRazem + FunduszeRazem + Zdrowotne
                 lblZUSRazem.Text = RazemZUS.ToString("n2")
             Else
                 lblZdrowotneInfo.Text = ""
@@ -522,7 +519,7 @@ Partial Public Class frmKalkulatorUmów
             End If
             lblZdrowotneOdliczane.Text = ZdrowotneOdliczane.ToString("n2")
 
-            Double.TryParse(PodatekDochodowy - ZdrowotneOdliczane, Zaliczka)
+            Zaliczka = PodatekDochodowy - ZdrowotneOdliczane
             lblZaliczka.Text = Zaliczka.ToString("n0")
             Double.TryParse(lblZaliczka.Text, Zaliczka)
         End If
@@ -530,7 +527,6 @@ Partial Public Class frmKalkulatorUmów
         ' Take-home is gross − employee social − health (capped where applied) − advance. For
         ' example, 1000 − 137.10 − 77.66 − 50 = 735.24.
         KwotaDoWypłaty = Brutto - SumaSpolecznego - Zdrowotne - Zaliczka
-        Double.TryParse(Brutto - SumaSpolecznego - Zdrowotne - Zaliczka, KwotaDoWypłaty)
 
         txtNetto.Text = KwotaDoWypłaty.ToString("n2")
         Double.TryParse(txtNetto.Text, KwotaDoWypłaty)
