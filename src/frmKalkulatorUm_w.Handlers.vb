@@ -256,7 +256,6 @@ Partial Public Class frmKalkulatorUmów
         WpisanaKwota = txtBrutto.Text
         If IsNumeric(WpisanaKwota) = True Then
             BruttoToNetto()
-        Else
         End If
     End Sub
 
@@ -264,7 +263,6 @@ Partial Public Class frmKalkulatorUmów
         WpisanaKwota = txtBrutto.Text
         If IsNumeric(WpisanaKwota) = True Then
             BruttoToNetto()
-        Else
         End If
     End Sub
 
@@ -272,7 +270,6 @@ Partial Public Class frmKalkulatorUmów
         WpisanaKwota = txtBrutto.Text
         If IsNumeric(WpisanaKwota) = True Then
             BruttoToNetto()
-        Else
         End If
     End Sub
     Private Sub chbRyczałt_Click(sender As System.Object, e As System.EventArgs) Handles chbRyczałt.Click
@@ -314,7 +311,6 @@ Partial Public Class frmKalkulatorUmów
                 Zaznaczony = 0
                 BruttoToNetto()
             End If
-        Else
         End If
 
         ' With the box checked, the from-1.10.2019 flag picks 17% and disables 17.75% and 32%.
@@ -369,7 +365,6 @@ Partial Public Class frmKalkulatorUmów
             ' the message and the box is cleared.
             If Wartość = "" Then
                 Wartość = "0"
-            Else
             End If
 
             If IsNumeric(Wartość) = True Then
@@ -402,7 +397,6 @@ Partial Public Class frmKalkulatorUmów
 
                     If IsNumeric(WpisanaKwota) = True Then
                         BruttoToNetto()
-                    Else
                     End If
                 End If
             Else
@@ -411,7 +405,6 @@ Partial Public Class frmKalkulatorUmów
                 chbLimitKup.Checked = False
                 If IsNumeric(WpisanaKwota) = True Then
                     BruttoToNetto()
-                Else
                 End If
             End If
 
@@ -425,7 +418,6 @@ Partial Public Class frmKalkulatorUmów
             If kup <= dblLimitKUP Then lblInfoKup.Text = ""
             If IsNumeric(WpisanaKwota) = True Then
                 BruttoToNetto()
-            Else
             End If
         End If
     End Sub
@@ -454,7 +446,6 @@ Partial Public Class frmKalkulatorUmów
         WpisanaKwota = txtBrutto.Text
         If IsNumeric(WpisanaKwota) = True Then
             BruttoToNetto()
-        Else
         End If
 
     End Sub
@@ -473,7 +464,6 @@ Partial Public Class frmKalkulatorUmów
         WpisanaKwota = txtBrutto.Text
         If IsNumeric(WpisanaKwota) = True Then
             BruttoToNetto()
-        Else
         End If
     End Sub
 
@@ -488,7 +478,6 @@ Partial Public Class frmKalkulatorUmów
         WpisanaKwota = txtBrutto.Text
         If IsNumeric(WpisanaKwota) = True Then
             BruttoToNetto()
-        Else
         End If
 
     End Sub

@@ -354,8 +354,8 @@ Partial Public Class frmKalkulatorUmów
                 ' example, 862.90 − 172.58 = 690.32 gives 690.
                 Dochód = Brutto - SumaSpolecznego - kup
                 Double.TryParse(Format(Dochód, "0"), Dochód)
-                If Dochód < 0 Then Dochód = 0 Else
-                    lblDochód.Text = Dochód.ToString("n0")
+                If Dochód < 0 Then Dochód = 0
+                lblDochód.Text = Dochód.ToString("n0")
                 Double.TryParse(lblDochód.Text, Dochód)
 
                 'Odliczenie dla osób do 26 roku życia
@@ -372,9 +372,9 @@ Partial Public Class frmKalkulatorUmów
                 PodatekHipotetyczny = Stawka * Dochód
                 Double.TryParse(Format(PodatekDochodowy, "0.00"), PodatekDochodowy)
                 Double.TryParse(Format(PodatekHipotetyczny, "0.00"), PodatekHipotetyczny)
-                If PodatekDochodowy < 0 Then PodatekDochodowy = 0 Else
-                    If PodatekHipotetyczny < 0 Then PodatekHipotetyczny = 0 Else
-                        lblPodatekDochodowy.Text = PodatekDochodowy.ToString("n2")
+                If PodatekDochodowy < 0 Then PodatekDochodowy = 0
+                If PodatekHipotetyczny < 0 Then PodatekHipotetyczny = 0
+                lblPodatekDochodowy.Text = PodatekDochodowy.ToString("n2")
                 lblPodatekHipotetyczny.Text = PodatekHipotetyczny.ToString("n2")
                 Double.TryParse(lblPodatekDochodowy.Text, PodatekDochodowy)
                 Double.TryParse(lblPodatekHipotetyczny.Text, PodatekHipotetyczny)
@@ -467,8 +467,8 @@ Partial Public Class frmKalkulatorUmów
 
             Dochód = Brutto - SumaSpolecznego - kup
             Double.TryParse(Format(Dochód, "0"), Dochód)
-            If Dochód < 0 Then Dochód = 0 Else
-                lblDochód.Text = Dochód.ToString("n0")
+            If Dochód < 0 Then Dochód = 0
+            lblDochód.Text = Dochód.ToString("n0")
             Double.TryParse(lblDochód.Text, Dochód)
 
             'Odliczenie dla osób do 26 roku życia
@@ -483,9 +483,9 @@ Partial Public Class frmKalkulatorUmów
             PodatekHipotetyczny = Stawka * Dochód
             Double.TryParse(Format(PodatekDochodowy, "0.00"), PodatekDochodowy)
             Double.TryParse(Format(PodatekHipotetyczny, "0.00"), PodatekHipotetyczny)
-            If PodatekDochodowy < 0 Then PodatekDochodowy = 0 Else
-                If PodatekHipotetyczny < 0 Then PodatekHipotetyczny = 0 Else
-                    lblPodatekDochodowy.Text = PodatekDochodowy.ToString("n2")
+            If PodatekDochodowy < 0 Then PodatekDochodowy = 0
+            If PodatekHipotetyczny < 0 Then PodatekHipotetyczny = 0
+            lblPodatekDochodowy.Text = PodatekDochodowy.ToString("n2")
             lblPodatekHipotetyczny.Text = PodatekHipotetyczny.ToString("n2")
             Double.TryParse(lblPodatekDochodowy.Text, PodatekDochodowy)
             Double.TryParse(lblPodatekHipotetyczny.Text, PodatekHipotetyczny)
@@ -546,8 +546,6 @@ Partial Public Class frmKalkulatorUmów
         WpisanaKwota = txtBrutto.Text
         If IsNumeric(WpisanaKwota) = True Then
             BruttoToNetto()
-        Else
-
         End If
     End Sub
 
@@ -557,8 +555,6 @@ Partial Public Class frmKalkulatorUmów
         WpisanaKwota = txtBrutto.Text
         If IsNumeric(WpisanaKwota) = True Then
             BruttoToNetto()
-        Else
-
         End If
     End Sub
 
@@ -612,8 +608,6 @@ Partial Public Class frmKalkulatorUmów
                 Stawka = 0.1775
                 BruttoToNetto()
             End If
-        Else
-
         End If
     End Sub
 
@@ -623,8 +617,6 @@ Partial Public Class frmKalkulatorUmów
                 Stawka = 0.17
                 BruttoToNetto()
             End If
-        Else
-
         End If
     End Sub
 
@@ -634,7 +626,6 @@ Partial Public Class frmKalkulatorUmów
                 Stawka = 0.18
                 BruttoToNetto()
             End If
-        Else
         End If
     End Sub
 
@@ -644,8 +635,6 @@ Partial Public Class frmKalkulatorUmów
                 Stawka = 0.32
                 BruttoToNetto()
             End If
-        Else
-
         End If
     End Sub
 
