@@ -4,32 +4,6 @@ Option Infer Off
 Partial Public Class frmKalkulatorUmów
     Inherits System.Windows.Forms.Form
 
-#Region "Stałe"
-
-#End Region
-
-
-#Region "Maks. podstawa do UP"
-
-#End Region
-
-#Region "Info o próbie zaokrągleń"
-    ' Kwota do wypłaty netto
-
-#End Region
-
-#Region "Konwersja wprowadzanej wartości netto do brutto"
-#End Region
-
-#Region "Odznaczanie i oznaczania"
-#End Region
-
-#Region "Obsługa limitu 50%KUP"
-    ' Określa górny próg kosztów uzyskania przychodu (dla obu umów łącznie)
-    ' Suma kosztów uzyskania przychodu wprowadzona w oknie dialogowym (InputBox)
-    ' Suma kosztów uzyskania przychodu dla każdej ze stron [pracodawca, pracownik] w danym roku 
-#End Region
-
     Private Sub btnNettoToBrutto_Click(sender As System.Object, e As System.EventArgs) Handles btnNettoToBrutto.Click
         ' Counts passes across all three search loops. The limits 200, 400 and 600 decide which
         ' loop runs and when the search gives up.
